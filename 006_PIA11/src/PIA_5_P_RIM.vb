@@ -1,6 +1,14 @@
 Partial Public NotInheritable Class PIA_5_P_RIM
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub cmdABBANDONA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdABBANDONA.Click
+        Close()
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart3()
 

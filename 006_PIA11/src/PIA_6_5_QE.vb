@@ -16,6 +16,10 @@ Partial Public NotInheritable Class PIA_6_5_QE
         InitializeComponent()
     End Sub
 
+    Private Sub ESCI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ESCI.Click
+        Close()
+    End Sub
+
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing AndAlso components IsNot Nothing Then
