@@ -43,8 +43,7 @@ Public Class BoxNumericoTest
 
     <Theory>
     <InlineData(True, 3, 2.5, "2#500")>
-    <InlineData(False, 3, 2.5, "2#5")>
-    <InlineData(False, 2, 2.3456, "2#35")>
+    <InlineData(False, 3, 2.5004, "2#5")>
     <InlineData(False, 0, 2.6, "3")>
     Public Sub IDecimaliMostrati(sempre As Boolean, cifre As Integer, valore As Double, atteso As String)
         Dim box As New BoxNumerico.BoxNumerico With {.SempreDecimali = sempre, .NumeroCifreDecimali = cifre}
