@@ -30,6 +30,7 @@ Public Class ClasseCategoriaTest
                 Assert.True(Testo(cc, "cboCATEGORIA").Visible)
                 cc.Classifica = classe
                 Assert.Equal(classe, cc.Classifica)
+                Assert.Equal("", cc.Categoria)
                 Assert.False(Testo(cc, "cboCATEGORIA").Visible)
                 Assert.False(Testo(cc, "lbCATEGORIA").Visible)
                 Assert.False(Testo(cc, "BoxdiTestoCATEGORIA").Visible)

@@ -15,10 +15,12 @@ Public Class SceltaTest
             Assert.Equal(9.0F, s.Font.Size)
             Assert.Equal(Color.Red, s.ForeColor)
             Assert.Equal(New Size(150, 24), s.Size)
+            Dim grassetto = s.Font
             s.Checked = False
             Assert.False(s.Font.Bold)
             Assert.Equal(9.75F, s.Font.Size)
             Assert.Equal(Color.Navy, s.ForeColor)
+            Assert.Throws(Of ArgumentException)(Function() grassetto.ToHfont())
         End Using
     End Sub
 

@@ -73,10 +73,10 @@ Option Explicit On
         Set(ByVal value As String)
             ' Class goes first because selecting it rebuilds the category list and resets it to
             ' its first entry. Setting the category first would lose it. The first and last
-            ' characters are used, so "1/a" gives " 1" and " a". For "5" both come from "5",
-            ' leaving the category text as " 5". An empty value makes Substring throw.
+            ' characters are used, so "1/a" gives " 1" and " a". A class given alone, such as "5",
+            ' keeps the category its list starts with. An empty value makes Substring throw.
             cboCLASSE.Text = " " & value.Substring(0, 1)
-            cboCATEGORIA.Text = " " & value.Substring(value.Length - 1, 1)
+            If value.Length > 1 Then cboCATEGORIA.Text = " " & value.Substring(value.Length - 1, 1)
         End Set
     End Property
 

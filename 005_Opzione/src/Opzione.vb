@@ -6,6 +6,7 @@ Public Class opzione
     Private mColoreIniziale As Color
     Private mNomeFont As String
     Private mAltezzaCarattere As Single
+    Private mFontCreato As Font
     Sub New()
         InitializeComponent()
         Font = New Font("TAHOMA", 9.75!, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -47,6 +48,9 @@ Public Class opzione
             ForeColor = mColoreIniziale
             Font = New Font(mNomeFont, mAltezzaCarattere, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         End If
+        ' Each toggle makes a new font, so the one the previous toggle made is released.
+        If mFontCreato IsNot Nothing Then mFontCreato.Dispose()
+        mFontCreato = Font
     End Sub
 
     Private Sub opzione_Layout(sender As Object, e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout

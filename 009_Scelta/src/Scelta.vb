@@ -8,6 +8,7 @@ Public Class Scelta
     Private mColoreIniziale As Color
     Private mNomeFont As String
     Private mAltezzaCarattere As Single
+    Private mFontCreato As Font
     Private mMantieniAltezza As Boolean
 
     <Category("z Nuove Proprietà"), Description("Colore del testo quando il controllo è segnato")> _
@@ -47,6 +48,9 @@ Public Class Scelta
             ForeColor = mColoreIniziale
             Font = New Font(mNomeFont, mAltezzaCarattere, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         End If
+        ' Each toggle makes a new font, so the one the previous toggle made is released.
+        If mFontCreato IsNot Nothing Then mFontCreato.Dispose()
+        mFontCreato = Font
     End Sub
 
     Private Sub Scelta_Layout(sender As Object, e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
