@@ -6,8 +6,6 @@ Public Class Scelta
 
     Private mColore As Color = Color.Maroon
     Private mColoreIniziale As Color
-    Private mNomeFont As String
-    Private mAltezzaCarattere As Single
     Private mFontCreato As Font
     Private mMantieniAltezza As Boolean
 
@@ -32,21 +30,21 @@ Public Class Scelta
     End Property
 
     Private Sub Scelta_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.CheckedChanged
-        mAltezzaCarattere = Font.Size
-        mNomeFont = Font.Name
+        Dim altezzaCarattere As Single = Font.Size
+        Dim nomeFont As String = Font.Name
         If Checked Then
             ' As in opzione, bold text drops by 0.75 pt unless MantieniAltezza keeps the size.
-            If Not mMantieniAltezza Then mAltezzaCarattere = mAltezzaCarattere - 0.75
+            If Not mMantieniAltezza Then altezzaCarattere = altezzaCarattere - 0.75
 
             mColoreIniziale = ForeColor
             ForeColor = mColore
 
-            Font = New Font(mNomeFont, mAltezzaCarattere, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+            Font = New Font(nomeFont, altezzaCarattere, FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Else
-            If Not mMantieniAltezza Then mAltezzaCarattere = mAltezzaCarattere + 0.75
+            If Not mMantieniAltezza Then altezzaCarattere = altezzaCarattere + 0.75
 
             ForeColor = mColoreIniziale
-            Font = New Font(mNomeFont, mAltezzaCarattere, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+            Font = New Font(nomeFont, altezzaCarattere, FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         End If
         ' Each toggle makes a new font, so the one the previous toggle made is released.
         If mFontCreato IsNot Nothing Then mFontCreato.Dispose()
