@@ -148,7 +148,7 @@ Public Class CatDes
     ''' It then selects the first destination, which fires the destination handler and sets the
     ''' grade range.
     ''' </summary>
-    Private Sub cboCLASSE_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CboCategoria.SelectedIndexChanged
+    Private Sub CboCategoria_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CboCategoria.SelectedIndexChanged
 
         ' Prima dell'assegnazione delle classi devono essere rimosse quelle gia' presenti.
         cboDestinazione.Items.Clear()
@@ -180,7 +180,7 @@ Public Class CatDes
     ''' = 0 set by the category handler. It shows the destination text, sets the grade range for the
     ''' category/destination pair, then puts the previous grade back, clamped to the new range.
     ''' </summary>
-    Private Sub cboCATEGORIA_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboDestinazione.SelectedIndexChanged
+    Private Sub cboDestinazione_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cboDestinazione.SelectedIndexChanged
 
         'Salva il valore della complessita' prima della modifica delle classi. Questo valore diverra' il default in caso di cambiamento di categorie e part. complessita'
         Dim vDefaultComplessita As Decimal = NumericUpDown1.Value
@@ -196,23 +196,23 @@ Public Class CatDes
                 Select Case cboDestinazione.Text
                     ' The control shows one decimal place, so a/1 allows 0.7 to 1.0. Double
                     ' literals such as 0.7 are converted to Decimal on assignment.
-                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(1, 1) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = CDec(1)
-                    Case " 2" : LblTestoDestinazione.Text = sNomeClassi(1, 2) : NumericUpDown1.Minimum = CDec(1) : NumericUpDown1.Maximum = CDec(1.3)
-                    Case " 3" : LblTestoDestinazione.Text = sNomeClassi(1, 3) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = CDec(1.3)
-                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(1, 4) : NumericUpDown1.Minimum = CDec(1) : NumericUpDown1.Maximum = CDec(1.3)
-                    Case " 5" : LblTestoDestinazione.Text = sNomeClassi(1, 5) : NumericUpDown1.Minimum = CDec(1) : NumericUpDown1.Maximum = CDec(1.3)
-                    Case " 6" : LblTestoDestinazione.Text = sNomeClassi(1, 6) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = CDec(1.3)
-                    Case " 7" : LblTestoDestinazione.Text = sNomeClassi(1, 7) : NumericUpDown1.Minimum = CDec(1) : NumericUpDown1.Maximum = CDec(1.3)
-                    Case " 8" : LblTestoDestinazione.Text = sNomeClassi(1, 8) : NumericUpDown1.Minimum = 1.3 : NumericUpDown1.Maximum = CDec(1.6)
+                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(1, 1) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 1
+                    Case " 2" : LblTestoDestinazione.Text = sNomeClassi(1, 2) : NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 1.3
+                    Case " 3" : LblTestoDestinazione.Text = sNomeClassi(1, 3) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 1.3
+                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(1, 4) : NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 1.3
+                    Case " 5" : LblTestoDestinazione.Text = sNomeClassi(1, 5) : NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 1.3
+                    Case " 6" : LblTestoDestinazione.Text = sNomeClassi(1, 6) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 1.3
+                    Case " 7" : LblTestoDestinazione.Text = sNomeClassi(1, 7) : NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 1.3
+                    Case " 8" : LblTestoDestinazione.Text = sNomeClassi(1, 8) : NumericUpDown1.Minimum = 1.3 : NumericUpDown1.Maximum = 1.6
                 End Select
 
                 ' Campi della Categoria " b" ------
 
             Case " b"
                 Select Case cboDestinazione.Text
-                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(2, 1) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = CDec(1)
-                    Case " 2" : LblTestoDestinazione.Text = sNomeClassi(2, 2) : NumericUpDown1.Minimum = CDec(1) : NumericUpDown1.Maximum = CDec(1.2)
-                    Case " 3" : LblTestoDestinazione.Text = sNomeClassi(2, 3) : NumericUpDown1.Minimum = 1.2 : NumericUpDown1.Maximum = CDec(1.3)
+                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(2, 1) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = 1
+                    Case " 2" : LblTestoDestinazione.Text = sNomeClassi(2, 2) : NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 1.2
+                    Case " 3" : LblTestoDestinazione.Text = sNomeClassi(2, 3) : NumericUpDown1.Minimum = 1.2 : NumericUpDown1.Maximum = 1.3
                 End Select
 
                 ' Campi della Categoria " c" ------
@@ -220,10 +220,10 @@ Public Class CatDes
             Case " c"
                 Select Case cboDestinazione.Text
                     Case " 1" : LblTestoDestinazione.Text = sNomeClassi(3, 1) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = 1.1
-                    Case " 2" : LblTestoDestinazione.Text = sNomeClassi(3, 2) : NumericUpDown1.Minimum = 1.1 : NumericUpDown1.Maximum = CDec(1.3)
+                    Case " 2" : LblTestoDestinazione.Text = sNomeClassi(3, 2) : NumericUpDown1.Minimum = 1.1 : NumericUpDown1.Maximum = 1.3
                     Case " 3" : LblTestoDestinazione.Text = sNomeClassi(3, 3) : NumericUpDown1.Minimum = 0.6 : NumericUpDown1.Maximum = 0.8
-                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(3, 4) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = CDec(1.2)
-                    Case " 5" : LblTestoDestinazione.Text = sNomeClassi(3, 5) : NumericUpDown1.Minimum = 0.6 : NumericUpDown1.Maximum = CDec(0.9)
+                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(3, 4) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = 1.2
+                    Case " 5" : LblTestoDestinazione.Text = sNomeClassi(3, 5) : NumericUpDown1.Minimum = 0.6 : NumericUpDown1.Maximum = 0.9
                     Case " 6" : LblTestoDestinazione.Text = sNomeClassi(3, 6) : NumericUpDown1.Minimum = 0.9 : NumericUpDown1.Maximum = 1.1
                 End Select
 
@@ -234,7 +234,7 @@ Public Class CatDes
                     Case " 1" : LblTestoDestinazione.Text = sNomeClassi(4, 1) : NumericUpDown1.Minimum = 0.4 : NumericUpDown1.Maximum = 0.5
                     Case " 2" : LblTestoDestinazione.Text = sNomeClassi(4, 2) : NumericUpDown1.Minimum = 0.5 : NumericUpDown1.Maximum = 0.7
                     Case " 3" : LblTestoDestinazione.Text = sNomeClassi(4, 3) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 0.9
-                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(4, 4) : NumericUpDown1.Minimum = 0.9 : NumericUpDown1.Maximum = CDec(1)
+                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(4, 4) : NumericUpDown1.Minimum = 0.9 : NumericUpDown1.Maximum = 1
                 End Select
 
                 ' Campi della Categoria " e" ------
@@ -258,27 +258,27 @@ Public Class CatDes
 
             Case " g"
                 Select Case cboDestinazione.Text
-                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(7, 1) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = CDec(1.2)
+                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(7, 1) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = 1.2
                     Case " 2" : LblTestoDestinazione.Text = sNomeClassi(7, 2) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 1.1
-                    Case " 3" : LblTestoDestinazione.Text = sNomeClassi(7, 3) : NumericUpDown1.Minimum = 0.9 : NumericUpDown1.Maximum = CDec(1.3)
-                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(7, 4) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = CDec(1.3)
+                    Case " 3" : LblTestoDestinazione.Text = sNomeClassi(7, 3) : NumericUpDown1.Minimum = 0.9 : NumericUpDown1.Maximum = 1.3
+                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(7, 4) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = 1.3
                 End Select
 
                 ' Campi della Categoria " h" ------
 
             Case " h"
                 Select Case cboDestinazione.Text
-                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(8, 1) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = CDec(1.2)
-                    Case " 2" : LblTestoDestinazione.Text = sNomeClassi(8, 2) : NumericUpDown1.Minimum = 0.9 : NumericUpDown1.Maximum = CDec(1.3)
-                    Case " 3" : LblTestoDestinazione.Text = sNomeClassi(8, 3) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = CDec(1.2)
-                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(8, 4) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = CDec(1.6)
+                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(8, 1) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 1.2
+                    Case " 2" : LblTestoDestinazione.Text = sNomeClassi(8, 2) : NumericUpDown1.Minimum = 0.9 : NumericUpDown1.Maximum = 1.3
+                    Case " 3" : LblTestoDestinazione.Text = sNomeClassi(8, 3) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = 1.2
+                    Case " 4" : LblTestoDestinazione.Text = sNomeClassi(8, 4) : NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 1.6
                 End Select
 
                 ' Campi della Categoria " i" ------
 
             Case " i"
                 Select Case cboDestinazione.Text
-                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(9, 1) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = CDec(1.5)
+                    Case " 1" : LblTestoDestinazione.Text = sNomeClassi(9, 1) : NumericUpDown1.Minimum = 0.8 : NumericUpDown1.Maximum = 1.5
                 End Select
 
             ' Uses the texts and limits of category a, matching the fallback list built by the
@@ -286,21 +286,21 @@ Public Class CatDes
             Case Else
                 Select Case cboDestinazione.Text
                     Case " 1" : LblTestoDestinazione.Text = sNomeClassi(1, 1)
-                        NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = CDec(1)
+                        NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 1
                     Case " 2" : LblTestoDestinazione.Text = sNomeClassi(1, 2)
-                        NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = CDec(1.3)
+                        NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 1.3
                     Case " 3" : LblTestoDestinazione.Text = sNomeClassi(1, 3)
-                        NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = CDec(1.3)
+                        NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 1.3
                     Case " 4" : LblTestoDestinazione.Text = sNomeClassi(1, 4)
-                        NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = CDec(1.3)
+                        NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 1.3
                     Case " 5" : LblTestoDestinazione.Text = sNomeClassi(1, 5)
-                        NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = CDec(1.3)
+                        NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 1.3
                     Case " 6" : LblTestoDestinazione.Text = sNomeClassi(1, 6)
-                        NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = CDec(1.3)
+                        NumericUpDown1.Minimum = 0.7 : NumericUpDown1.Maximum = 1.3
                     Case " 7" : LblTestoDestinazione.Text = sNomeClassi(1, 7)
-                        NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = CDec(1.3)
+                        NumericUpDown1.Minimum = 1 : NumericUpDown1.Maximum = 1.3
                     Case " 8" : LblTestoDestinazione.Text = sNomeClassi(1, 8)
-                        NumericUpDown1.Minimum = 1.3 : NumericUpDown1.Maximum = CDec(1.6)
+                        NumericUpDown1.Minimum = 1.3 : NumericUpDown1.Maximum = 1.6
                 End Select
 
         End Select
@@ -321,7 +321,7 @@ Public Class CatDes
     ''' destination list. One choice can therefore raise CategoriaDestinazioneCambiata several
     ''' times, and typing raises it on each keystroke.
     ''' </summary>
-    Private Sub cboCLASSE_TextChanged(sender As Object, e As System.EventArgs) Handles CboCategoria.TextChanged
+    Private Sub CboCategoria_TextChanged(sender As Object, e As System.EventArgs) Handles CboCategoria.TextChanged
         RaiseEvent CategoriaDestinazioneCambiata(Me, e)
     End Sub
 
@@ -329,7 +329,7 @@ Public Class CatDes
     ''' The same event covers both parts, so the host reads CategoriaDestinazione to learn what
     ''' changed.
     ''' </summary>
-    Private Sub cboCATEGORIA_TextChanged(sender As Object, e As System.EventArgs) Handles cboDestinazione.TextChanged
+    Private Sub cboDestinazione_TextChanged(sender As Object, e As System.EventArgs) Handles cboDestinazione.TextChanged
         RaiseEvent CategoriaDestinazioneCambiata(Me, e)
     End Sub
 
