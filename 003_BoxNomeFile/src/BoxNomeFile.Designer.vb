@@ -75,8 +75,6 @@ Partial Class BoxNomeFile
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents BoxTesto1 As BoxTesto.BoxTesto.BoxTesto
-    Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents BoxInputNomeFile As BoxTesto.BoxTesto.BoxTesto
     Friend WithEvents PulsanteDiRicerca As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog

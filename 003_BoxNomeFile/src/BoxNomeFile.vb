@@ -59,17 +59,15 @@ Public Class BoxNomeFile
     End Sub
 
     
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PulsanteDiRicerca.Click
-        Dim risultatoRicerca As DialogResult
-        risultatoRicerca = OpenFileDialog1.ShowDialog()
+    Private Sub PulsanteDiRicerca_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PulsanteDiRicerca.Click
         ' A cancelled dialog leaves the path unchanged.
-        If risultatoRicerca = System.Windows.Forms.DialogResult.OK Then BoxInputNomeFile.Text = OpenFileDialog1.FileName
+        If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then BoxInputNomeFile.Text = OpenFileDialog1.FileName
 
     End Sub
 
     
 
-    Private Sub BoxDiTesto1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoxInputNomeFile.TextChanged
+    Private Sub BoxInputNomeFile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoxInputNomeFile.TextChanged
         ' Raised on every text change, so each keystroke, each dialog pick and each FileName set
         ' fires it. The event carries no data, so handlers read FileName.
         RaiseEvent FileCambiato()
