@@ -101,7 +101,7 @@ Public Class IDOpere
         lblGC.Text = TavolaZ1(i + 1, 8)
 
     End Sub
-    Private Sub cboID_TextChanged(sender As System.Object, e As System.EventArgs) Handles cboIDOpere.TextChanged
+    Private Sub cboIDOpere_TextChanged(sender As System.Object, e As System.EventArgs) Handles cboIDOpere.TextChanged
 
         RaiseEvent IDCambiato(Me, e)
 
@@ -134,44 +134,43 @@ Public Class IDOpere
 
     End Sub
     ''' <summary>
-    ''' Fills all eight columns for rows 1 to 61. Colonna is used as the row index, the first
-    ''' dimension, throughout this procedure.
+    ''' Fills all eight columns for rows 1 to 61.
     ''' </summary>
     Private Sub PopolaTabella(ByRef Cella As String(,))
-        Dim Colonna As Byte = 1
+        Dim Riga As Byte = 1
 
         ' The category ranges must line up with the code prefixes in column 3: rows 1-22 E, 23-28
         ' S, 29-41 IA/IB, 42-44 V, 45-49 D, 50-52 T, 53-58 P, 59-61 U.
-        For Colonna = 1 To 22 'EDILIZIA
-            Cella(Colonna, 1) = "EDILIZIA"
+        For Riga = 1 To 22 'EDILIZIA
+            Cella(Riga, 1) = "EDILIZIA"
         Next
 
-        For Colonna = 23 To 28 'STRUTTURE
-            Cella(Colonna, 1) = "STRUTTURE"
+        For Riga = 23 To 28 'STRUTTURE
+            Cella(Riga, 1) = "STRUTTURE"
         Next
 
-        For Colonna = 29 To 41 'IMPIANTI
-            Cella(Colonna, 1) = "IMPIANTI"
+        For Riga = 29 To 41 'IMPIANTI
+            Cella(Riga, 1) = "IMPIANTI"
         Next
 
-        For Colonna = 42 To 44 'INFRASTRUTTURE PER LA MOBILITA'
-            Cella(Colonna, 1) = "INFRASTRUTTURE PER LA MOBILITÀ"
+        For Riga = 42 To 44 'INFRASTRUTTURE PER LA MOBILITA'
+            Cella(Riga, 1) = "INFRASTRUTTURE PER LA MOBILITÀ"
         Next
 
-        For Colonna = 45 To 49 'IDRAULICA
-            Cella(Colonna, 1) = "IDRAULICA"
+        For Riga = 45 To 49 'IDRAULICA
+            Cella(Riga, 1) = "IDRAULICA"
         Next
 
-        For Colonna = 50 To 52 'TECNOLOGIE DELL'INFORMAZIONE e DELLA COMUNICAZIONE
-            Cella(Colonna, 1) = "TECNOLOGIE DELL'INFORMAZIONE e DELLA COMUNICAZIONE"
+        For Riga = 50 To 52 'TECNOLOGIE DELL'INFORMAZIONE e DELLA COMUNICAZIONE
+            Cella(Riga, 1) = "TECNOLOGIE DELL'INFORMAZIONE e DELLA COMUNICAZIONE"
         Next
 
-        For Colonna = 53 To 58 'PAESAGGIO, AMBIENTE, NATURALIZZAZIONE, AGROALIMENTARE, ZOOTECNICA, RURALITà, FORESTE
-            Cella(Colonna, 1) = "PAESAGGIO, AMBIENTE, NATURALIZZAZIONE, AGROALIMENTARE, ZOOTECNICA, RURALITÀ, FORESTE"
+        For Riga = 53 To 58 'PAESAGGIO, AMBIENTE, NATURALIZZAZIONE, AGROALIMENTARE, ZOOTECNICA, RURALITà, FORESTE
+            Cella(Riga, 1) = "PAESAGGIO, AMBIENTE, NATURALIZZAZIONE, AGROALIMENTARE, ZOOTECNICA, RURALITÀ, FORESTE"
         Next
 
-        For Colonna = 59 To 61 'TERRITORIO E URBANISTICA
-            Cella(Colonna, 1) = "TERRITORIO E URBANISTICA"
+        For Riga = 59 To 61 'TERRITORIO E URBANISTICA
+            Cella(Riga, 1) = "TERRITORIO E URBANISTICA"
         Next
 
 #Region " Destinazione Funzionale"
@@ -383,8 +382,8 @@ Public Class IDOpere
         Cella(47, 4) = "VII/b"
         Cella(48, 4) = "VIII"
         Cella(49, 4) = "VIII"
-        For Colonna = 50 To 61
-            Cella(Colonna, 4) = ""
+        For Riga = 50 To 61
+            Cella(Riga, 4) = ""
         Next
 
 #End Region
@@ -393,37 +392,37 @@ Public Class IDOpere
 
         ' Shown in lbl71 beside the D.M. 18/11/1971 caption. All 22 E rows share I/b, and rows 45
         ' to 61 are left blank.
-        For Colonna = 1 To 22
-            Cella(Colonna, 5) = "I/b"
+        For Riga = 1 To 22
+            Cella(Riga, 5) = "I/b"
         Next
         Cella(23, 5) = "I/b"
         Cella(24, 5) = "III"
         Cella(25, 5) = "I/b"
-        For Colonna = 26 To 28
-            Cella(Colonna, 5) = "III"
+        For Riga = 26 To 28
+            Cella(Riga, 5) = "III"
         Next
         Cella(29, 5) = "I/b"
         Cella(30, 5) = "I/b"
         Cella(31, 5) = "III"
-        For Colonna = 32 To 36
-            Cella(Colonna, 5) = "I/b"
+        For Riga = 32 To 36
+            Cella(Riga, 5) = "I/b"
         Next
         Cella(37, 5) = "II/a"
         Cella(38, 5) = "II/a"
         Cella(39, 5) = "II/b"
-        For Colonna = 40 To 44
-            Cella(Colonna, 5) = "III"
+        For Riga = 40 To 44
+            Cella(Riga, 5) = "III"
         Next
-        For Colonna = 45 To 61
-            Cella(Colonna, 5) = ""
+        For Riga = 45 To 61
+            Cella(Riga, 5) = ""
         Next
 
 #End Region
 
 #Region " Corrispondenze"
         ' Shown in lbl91 beside the D.M. 232/1991 caption. Only rows 53 to 60 carry a value.
-        For Colonna = 1 To 52
-            Cella(Colonna, 6) = ""
+        For Riga = 1 To 52
+            Cella(Riga, 6) = ""
         Next
         Cella(53, 6) = "Parte IV sez. I"
         Cella(54, 6) = "Parte IV sez. I"
