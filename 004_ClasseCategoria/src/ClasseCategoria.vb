@@ -223,7 +223,6 @@ Option Explicit On
             ' until the class changes again.
             Case " 5"
                 Me.BoxdiTestoCATEGORIA.Text = Nothing
-                Me.BoxdiTestoCATEGORIA.Text = Nothing
                 Me.lbCATEGORIA.Visible = False
                 Me.cboCATEGORIA.Visible = False
                 Me.BoxdiTestoCATEGORIA.Visible = False
@@ -244,7 +243,6 @@ Option Explicit On
                         Me.BoxdiTestoCATEGORIA.Text = sNomeClassi(7, 3)
                 End Select
             Case " 8"
-                Me.BoxdiTestoCATEGORIA.Text = Nothing
                 Me.BoxdiTestoCATEGORIA.Text = Nothing
                 Me.lbCATEGORIA.Visible = False
                 Me.cboCATEGORIA.Visible = False
