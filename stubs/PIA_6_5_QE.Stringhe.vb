@@ -1,4 +1,4 @@
-' Stand-in: the encoded strings that the H names of PIA_6_5_QE.5 stand for are not in the sources; each name gives empty text and nothing is decoded.
+' Stand-in: the encoded strings that the H names of PIA_6_5_QE.AltriOnorari.Designer.vb stand for are not in the sources; each name gives empty text and nothing is decoded.
 Friend Module StringheNascoste
     Friend Const H44 As String = ""
     Friend Const H40C As String = ""
